@@ -23,6 +23,7 @@ Public Class Form3
             Dim other As New Form2()
             If FFORM2 = "OLD" Then
                 Call TextBoxCls()
+                FileClose(filenum)
                 GoTo label0
             End If
         End If
