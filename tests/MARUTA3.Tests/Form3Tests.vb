@@ -94,6 +94,14 @@ Public Class Form3Tests
         Return form
     End Function
 
+    ''' <summary>Runs act on a file in tf units, and checks that the file is kept byte for byte.</summary>
+    Private Sub RunKeepingTheFile(act As Action(Of Form3))
+        WriteData(1)
+        Dim before = File.ReadAllBytes(dataFile)
+        Run(act)
+        Assert.Equal(before, File.ReadAllBytes(dataFile))
+    End Sub
+
     ''' <summary>Clicks OK with the answers given and returns the messages shown.</summary>
     Private Shared Function ClickOk(form As Form3, ParamArray answers() As String) As List(Of String)
         Using box As New MsgBoxAnswers(answers)
@@ -158,46 +166,37 @@ Public Class Form3Tests
     <InlineData("TextBox301", "0", "控木控長が0m以下は計算できません")>
     <InlineData("TextBox315", "30.5", "背面土と壁体丸太面との摩擦角が内部摩擦角以上です、変更します！")>
     Public Sub OkOnACheckedMistake_SpeaksFocusesTheFieldAndWritesNothing(name As String, text As String, message As String)
-        WriteData(1)
-        Dim before = File.ReadAllBytes(dataFile)
-        Run(Sub(form)
-                Dim c = Field(form, name)
-                If TypeOf c Is ListBox Then CType(c, ListBox).ClearSelected() Else c.Text = text
-                Assert.Equal({message}, ClickOk(form))
-                Assert.Same(c, form.ActiveControl)
-                Assert.True(form.Visible)
-            End Sub)
-        Assert.Equal(before, File.ReadAllBytes(dataFile))
+        RunKeepingTheFile(Sub(form)
+                              Dim c = Field(form, name)
+                              If TypeOf c Is ListBox Then CType(c, ListBox).ClearSelected() Else c.Text = text
+                              Assert.Equal({message}, ClickOk(form))
+                              Assert.Same(c, form.ActiveControl)
+                              Assert.True(form.Visible)
+                          End Sub)
     End Sub
 
     <Fact>
     Public Sub OkThenNo_ClearsTheFieldsAndKeepsTheFile()
-        WriteData(1)
-        Dim before = File.ReadAllBytes(dataFile)
-        Run(Sub(form)
-                form.TextBox301.Text = "3"
-                Assert.Equal({"入力終了ＯＫ"}, ClickOk(form, "No"))
-                Assert.All(TextBoxes(form), Sub(box) Assert.Equal("", box.Text))
-                Assert.True(form.Visible)
-            End Sub)
-        Assert.Equal(before, File.ReadAllBytes(dataFile))
+        RunKeepingTheFile(Sub(form)
+                              form.TextBox301.Text = "3"
+                              Assert.Equal({"入力終了ＯＫ"}, ClickOk(form, "No"))
+                              Assert.All(TextBoxes(form), Sub(box) Assert.Equal("", box.Text))
+                              Assert.True(form.Visible)
+                          End Sub)
     End Sub
 
     <Fact>
     Public Sub Cancel_YesClearsAndStays_NoClosesWithoutWriting()
-        WriteData(1)
-        Dim before = File.ReadAllBytes(dataFile)
-        Dim cancelled = Run(Sub(form)
-                                Using box As New MsgBoxAnswers("Yes", "No")
-                                    form.Button302.PerformClick()
-                                    Assert.All(TextBoxes(form), Sub(b) Assert.Equal("", b.Text))
-                                    Assert.True(form.Visible)
-                                    form.Button302.PerformClick()
-                                    Assert.Equal({"データ再入力", "データ再入力"}, box.Texts)
-                                End Using
-                                Assert.True(form.IsDisposed)
-                            End Sub)
-        Assert.Equal(before, File.ReadAllBytes(dataFile))
+        RunKeepingTheFile(Sub(form)
+                              Using box As New MsgBoxAnswers("Yes", "No")
+                                  form.Button302.PerformClick()
+                                  Assert.All(TextBoxes(form), Sub(b) Assert.Equal("", b.Text))
+                                  Assert.True(form.Visible)
+                                  form.Button302.PerformClick()
+                                  Assert.Equal({"データ再入力", "データ再入力"}, box.Texts)
+                              End Using
+                              Assert.True(form.IsDisposed)
+                          End Sub)
     End Sub
 
     <Fact>
@@ -237,13 +236,10 @@ Public Class Form3Tests
 
     <Fact>
     Public Sub QueryAnsweredYes_StopsOnTheFieldAndWritesNothing()
-        WriteData(1)
-        Dim before = File.ReadAllBytes(dataFile)
-        Run(Sub(form)
-                form.TextBox301.Text = "12"
-                Assert.Equal({"控木控長が10m以上です？変更しますか！", "変更する"}, ClickOk(form, "Yes"))
-                Assert.Same(form.TextBox301, form.ActiveControl)
-            End Sub)
-        Assert.Equal(before, File.ReadAllBytes(dataFile))
+        RunKeepingTheFile(Sub(form)
+                              form.TextBox301.Text = "12"
+                              Assert.Equal({"控木控長が10m以上です？変更しますか！", "変更する"}, ClickOk(form, "Yes"))
+                              Assert.Same(form.TextBox301, form.ActiveControl)
+                          End Sub)
     End Sub
 End Class
