@@ -1,4 +1,3 @@
-Imports System.Runtime.ExceptionServices
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -205,7 +204,7 @@ Public Class Form3Tests
         Dim visited As New List(Of String)
         Run(Sub(form)
                 ' Enter reaches the focused control's KeyPress event, which Form3 handles.
-                Dim press = GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Dim press = GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance)
                 form.CheckedListBox1.Focus()
                 For I = 1 To 23
                     press.Invoke(form.ActiveControl, {New KeyPressEventArgs(ChrW(Keys.Enter))})

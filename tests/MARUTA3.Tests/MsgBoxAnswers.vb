@@ -1,4 +1,3 @@
-Imports System.Reflection
 
 ''' <summary>
 ''' Answers the message boxes that Form3 opens on this thread: a Timer clicks, on each new box, the
