@@ -1,4 +1,3 @@
-
 ''' <summary>
 ''' Answers the message boxes that Form3 opens on this thread: a Timer clicks, on each new box, the
 ''' button named next (or, when none is left, the box's last button: No or OK), and keeps each
