@@ -15,11 +15,12 @@ Public Module Module1
 
     ''' <summary>
     ''' Opens Form3 on the data file named by the first argument, or on MARUTA3.DAT in the current
-    ''' folder. A file that does not exist yet starts Form3 blank; an existing one gives D(1) first.
+    ''' folder. A file that does not exist yet, or holds no records, starts Form3 blank; any other
+    ''' gives D(1) first.
     ''' </summary>
     Public Sub Main(ByVal args() As String)
         savefile = If(args.Length > 0, args(0), "MARUTA3.DAT")
-        If Not System.IO.File.Exists(savefile) Then
+        If Not System.IO.File.Exists(savefile) OrElse FileLen(savefile) = 0 Then
             FFORM2 = "OLD"
         Else
             filenum = FreeFile()

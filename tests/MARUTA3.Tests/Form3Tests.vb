@@ -115,7 +115,7 @@ Public Class Form3Tests
     End Sub
 
     <Fact>
-    Public Sub Start_OpensTheNamedFileInItsUnits_OrBlankWhenItIsMissing()
+    Public Sub Start_OpensTheNamedFileInItsUnits_OrBlankWhenItIsMissingOrEmpty()
         WriteData(2)
         Run(Sub(form)
                 AssertCaptions(form, "kN")
@@ -123,6 +123,10 @@ Public Class Form3Tests
             End Sub)
 
         File.Delete(dataFile)
+        Run(Sub(form) Assert.All(TextBoxes(form), Sub(box) Assert.Equal("", box.Text)))
+
+        ' That run left the file behind with no records: it opens blank too.
+        Assert.Equal(0, New FileInfo(dataFile).Length)
         Run(Sub(form) Assert.All(TextBoxes(form), Sub(box) Assert.Equal("", box.Text)))
     End Sub
 
