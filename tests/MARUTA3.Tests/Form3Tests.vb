@@ -122,12 +122,13 @@ Public Class Form3Tests
                 Assert.Equal("3.000", form.TextBox308.Text)
             End Sub)
 
+        Dim blank As Action(Of Form3) = Sub(form) Assert.All(TextBoxes(form), Sub(box) Assert.Equal("", box.Text))
         File.Delete(dataFile)
-        Run(Sub(form) Assert.All(TextBoxes(form), Sub(box) Assert.Equal("", box.Text)))
+        Run(blank)
 
         ' That run left the file behind with no records: it opens blank too.
         Assert.Equal(0, New FileInfo(dataFile).Length)
-        Run(Sub(form) Assert.All(TextBoxes(form), Sub(box) Assert.Equal("", box.Text)))
+        Run(blank)
     End Sub
 
     <Fact>
