@@ -85,13 +85,15 @@ label0:
     ''' <summary>
     ''' Reads every field into D, checks it, and writes D(100) to D(229) back on confirmation. A
     ''' failed check closes the file and returns with focus on the field, so the form stays open and
-    ''' nothing is written.
+    ''' nothing is written; a field that is empty or not a number does the same, without the focus.
     ''' </summary>
     Private Sub Button301_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button301.Click
 
         filenum = FreeFile() '現在使用されていないフリーのファイル番号
         FileOpen(filenum, savefile, OpenMode.Random)
 
+        ' An empty or non-numeric field fails its conversion and goes to labele.
+        On Error GoTo labele
         D(101) = TextBox301.Text
         D(102) = TextBox302.Text
         D(104) = TextBox303.Text
@@ -112,6 +114,7 @@ label0:
         D(120) = TextBox2.Text
         D(121) = TextBox3.Text
         D(122) = TextBox4.Text
+        On Error GoTo 0
 
         ' Only the highlighted item counts; checkmarks are never read. With no selection
         ' SelectedIndex is -1, giving 0, which the range check below rejects.
@@ -444,6 +447,8 @@ label6:
 
         ' Valid input jumps over the labelf exit.
         GoTo label7
+labele:
+        Msg = MsgBox("未入力または数値でないデータがあります", MsgBoxStyle.OkOnly, "データ入力ミス")
 labelf:
         FileClose(filenum)
         Exit Sub

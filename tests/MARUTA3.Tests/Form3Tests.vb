@@ -178,6 +178,23 @@ Public Class Form3Tests
                           End Sub)
     End Sub
 
+    ''' <summary>
+    ''' An empty field is reported instead of ending the program, and the file is closed again, so
+    ''' OK saves once the field is filled.
+    ''' </summary>
+    <Fact>
+    Public Sub OkOnAnEmptyField_SpeaksThenSavesOnceItIsFilled()
+        WriteData(1)
+        Run(Sub(form)
+                form.TextBox303.Text = ""
+                Assert.Equal({"未入力または数値でないデータがあります"}, ClickOk(form))
+                Assert.True(form.Visible)
+                form.TextBox303.Text = "4"
+                Assert.Equal({"入力終了ＯＫ"}, ClickOk(form, "Yes"))
+            End Sub)
+        Assert.Equal(4.0, Record(104))
+    End Sub
+
     <Fact>
     Public Sub OkThenNo_ClearsTheFieldsAndKeepsTheFile()
         RunKeepingTheFile(Sub(form)
